@@ -1,0 +1,9 @@
+Module Program
+    Sub Main(args As String())
+        Global.My.Resources.Culture = New System.Globalization.CultureInfo(args(0))
+        For Each name In args.Skip(1)
+            Dim value = Global.My.Resources.ResourceManager.GetString(name, Global.My.Resources.Culture)
+            Console.WriteLine(name & ": " & If(value, "the table holds none"))
+        Next
+    End Sub
+End Module
